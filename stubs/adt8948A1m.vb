@@ -214,6 +214,16 @@ Module adt8948A1m
     End Function
 
     ''' <summary>
+    ''' Reads a value of the axis into value.
+    ''' </summary>
+    Private Function Read(ByVal cardNo As Integer, ByVal axisNo As Integer, ByRef value As Integer, ByVal field As Func(Of Axis, Integer)) As Integer
+        Dim a As Axis = FindAxis(cardNo, axisNo)
+        If a Is Nothing Then Return 1
+        value = field(a)
+        Return 0
+    End Function
+
+    ''' <summary>
     ''' Opens the library; returns the number of cards, as STANDIN_CARDS says.
     ''' </summary>
     Public Function adt8940a1_initial() As Integer
@@ -249,27 +259,18 @@ Module adt8948A1m
     End Function
 
     Public Function adt8940a1_get_command_pos(ByVal cardNo As Integer, ByVal axisNo As Integer, ByRef pos As Integer) As Integer
-        Dim a As Axis = FindAxis(cardNo, axisNo)
-        If a Is Nothing Then Return 1
-        pos = a.LogPos
-        Return 0
+        Return Read(cardNo, axisNo, pos, Function(a) a.LogPos)
     End Function
 
     Public Function adt8940a1_get_actual_pos(ByVal cardNo As Integer, ByVal axisNo As Integer, ByRef pos As Integer) As Integer
-        Dim a As Axis = FindAxis(cardNo, axisNo)
-        If a Is Nothing Then Return 1
-        pos = a.ActPos
-        Return 0
+        Return Read(cardNo, axisNo, pos, Function(a) a.ActPos)
     End Function
 
     ''' <summary>
     ''' The drive speed while the axis moves, 0 while it stands.
     ''' </summary>
     Public Function adt8940a1_get_speed(ByVal cardNo As Integer, ByVal axisNo As Integer, ByRef speed As Integer) As Integer
-        Dim a As Axis = FindAxis(cardNo, axisNo)
-        If a Is Nothing Then Return 1
-        speed = If(a.Move Is Nothing, 0, a.Move.Speed)
-        Return 0
+        Return Read(cardNo, axisNo, speed, Function(a) If(a.Move Is Nothing, 0, a.Move.Speed))
     End Function
 
     Public Function adt8940a1_read_bit(ByVal cardNo As Integer, ByVal number As Integer) As Integer
@@ -464,17 +465,11 @@ Module adt8948A1m
     End Function
 
     Public Function adt8940a1_get_lock_status(ByVal cardNo As Integer, ByVal axisNo As Integer, ByRef status As Integer) As Integer
-        Dim a As Axis = FindAxis(cardNo, axisNo)
-        If a Is Nothing Then Return 1
-        status = a.LatchStatus
-        Return 0
+        Return Read(cardNo, axisNo, status, Function(a) a.LatchStatus)
     End Function
 
     Public Function adt8940a1_get_lock_position(ByVal cardNo As Integer, ByVal axisNo As Integer, ByRef pos As Integer) As Integer
-        Dim a As Axis = FindAxis(cardNo, axisNo)
-        If a Is Nothing Then Return 1
-        pos = a.LatchPos
-        Return 0
+        Return Read(cardNo, axisNo, pos, Function(a) a.LatchPos)
     End Function
 
     Public Function adt8940a1_clr_lock_status(ByVal cardNo As Integer, ByVal axisNo As Integer) As Integer
