@@ -148,16 +148,16 @@ Partial Public Class MianForm
         Dim i As Integer
         Dim bEnable As Boolean
         RefreshPara()
-        ' The flag flips on every change. Manual drive is set up when the flag was True before the
-        ' change, and it is disabled on all four axes otherwise.
+        ' The flag flips on every change. Manual drive is set up when the flag turns True, and it is
+        ' disabled on all four axes when it turns False.
         If g_CheckManual Then
             g_CheckManual = False
             CheckManual.Text = "启用手动驱动"
-            bEnable = True
+            bEnable = False
         Else
             g_CheckManual = True
             CheckManual.Text = "禁用手动驱动"
-            bEnable = False
+            bEnable = True
         End If
         If bEnable Then
             ' When unchecked, each axis gets a fixed pulse count. When checked, it runs
@@ -365,12 +365,9 @@ done:
         If RLLow.Checked Then m_effective = 0
         If RLHigh.Checked Then m_effective = 1
     End Sub
-    ''' <summary>
-    ''' This handler does not read the radio buttons, so it sends m_counter and m_effective as they
-    ''' stand.
-    ''' </summary>
     Private Sub BtnLockMode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLockMode.Click
         Dim i As Integer
+        RefreshPara1ock()
         For i = 1 To MaxAxi
             CtrlCard.Setup_LockPosition(i, 1, m_counter, m_effective)
         Next
@@ -384,8 +381,8 @@ done:
         ' An axis with no latch keeps 0 in arrPos, so a 0 in the message can mean either no latch
         ' or a latch at 0. The message reads four entries, so MaxAxi must be at least 4.
         For i = 0 To MaxAxi - 1
-            CtrlCard.Get_LockStatus(i, status)
-            If status Then CtrlCard.Get_LockPosition(i, arrPos(i))
+            CtrlCard.Get_LockStatus(i + 1, status)
+            If status Then CtrlCard.Get_LockPosition(i + 1, arrPos(i))
         Next
         MsgBox("锁存的位置    X:" & arrPos(0) & "  Y:" & arrPos(1) & "  Z:" & arrPos(2) & "  A:" & arrPos(3), , )
     End Sub
@@ -393,7 +390,7 @@ done:
     Private Sub BtnClearLock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClearLock.Click
         Dim i As Integer
         For i = 0 To MaxAxi - 1
-            CtrlCard.Clr_LockStatus(i)
+            CtrlCard.Clr_LockStatus(i + 1)
         Next
     End Sub
 
@@ -414,10 +411,10 @@ checkstatus:
         For i = 0 To MaxAxi - 1
             ' One effectiveHigh setting sets the active level for the limit, STOP0 and STOP1
             ' signals on every axis.
-            CtrlCard.Setup_PulseMode(i, pulseMode2.Checked)
-            CtrlCard.Setup_LimitMode(i, ENABLE_LMT1.Checked, ENABLE_LMT2.Checked, effectiveHigh.Checked)
-            CtrlCard.Setup_Stop0Mode(i, Stop0Signal2.Checked, effectiveHigh.Checked)
-            CtrlCard.Setup_Stop1Mode(i, Stop1Signal2.Checked, effectiveHigh.Checked)
+            CtrlCard.Setup_PulseMode(i + 1, pulseMode2.Checked)
+            CtrlCard.Setup_LimitMode(i + 1, ENABLE_LMT1.Checked, ENABLE_LMT2.Checked, effectiveHigh.Checked)
+            CtrlCard.Setup_Stop0Mode(i + 1, Stop0Signal2.Checked, effectiveHigh.Checked)
+            CtrlCard.Setup_Stop1Mode(i + 1, Stop1Signal2.Checked, effectiveHigh.Checked)
         Next i
 
         CtrlCard.Setup_HardStop(ENABLE_HAR.Checked, HARHIGH.Checked)

@@ -40,7 +40,7 @@ Partial Public Class MianForm
         Dim i As Integer
         ' Always writes outputs 0 to 15, whatever MaxOUT is, so TOutput needs at least 16 entries.
         For i = 0 To 15
-            If TOutput(i).Checked = 1 Then
+            If TOutput(i).Checked Then
                 Write_Output(i, 1)
             Else
                 Write_Output(i, 0)

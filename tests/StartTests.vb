@@ -20,4 +20,14 @@ Public Class StartTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub ChooseCard_ShowsItsVersionAndSendsLaterCallsToIt()
+        Using window As New Window(2)
+            window.Form.CardIndex.SelectedIndex = 1
+            Assert.Equal("硬件版本：2.1", window.Form.ToolStripStatusLabel1.Text)
+            window.Form.BtnClear.PerformClick()
+            Assert.Contains("adt8940a1_set_command_pos(1, 4, 0) = 0", window.Calls())
+        End Using
+    End Sub
+
 End Class
