@@ -9,14 +9,13 @@ Public Class IOTests
             f.OUT3.Checked = True
             window.Run(5, Function() f.IN39.Checked)
             Assert.Equal({False, True, False, True}, {f.INO.Checked, f.IN5.Checked, f.IN6.Checked, f.IN39.Checked})
-            Dim writes As Func(Of String()) = Function() window.Calls().Where(Function(c) c.StartsWith("adt8940a1_write_bit")).ToArray()
-            Assert.Equal({"adt8940a1_write_bit(0, 3, 1) = 0"}, writes())
+            Assert.Equal({"adt8940a1_write_bit(0, 3, 1) = 0"}, window.Calls("adt8940a1_write_bit"))
             f.BtnAllOpen.PerformClick()
             window.Run(0.3)
-            Assert.Equal(Enumerable.Range(0, 16).Where(Function(n) n <> 3).Select(Function(n) $"adt8940a1_write_bit(0, {n}, 1) = 0"), writes().Skip(1))
+            Assert.Equal(Enumerable.Range(0, 16).Where(Function(n) n <> 3).Select(Function(n) $"adt8940a1_write_bit(0, {n}, 1) = 0"), window.Calls("adt8940a1_write_bit").Skip(1))
             f.BtnAllClose.PerformClick()
             window.Run(0.3)
-            Assert.Equal(Enumerable.Range(0, 16).Select(Function(n) $"adt8940a1_write_bit(0, {n}, 0) = 0"), writes().Skip(16))
+            Assert.Equal(Enumerable.Range(0, 16).Select(Function(n) $"adt8940a1_write_bit(0, {n}, 0) = 0"), window.Calls("adt8940a1_write_bit").Skip(16))
         End Using
     End Sub
 

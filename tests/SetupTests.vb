@@ -14,14 +14,14 @@ Public Class SetupTests
             f.m_bManualContinue.Checked = True
             f.CheckManual.Checked = True
             Assert.Equal("禁用手动驱动", f.CheckManual.Text)
-            Assert.Equal({"adt8940a1_manual_continue(0, 1) = 0", "adt8940a1_manual_continue(0, 2) = 0"}, window.Calls().Where(Function(c) c.StartsWith("adt8940a1_manual")))
+            Assert.Equal({"adt8940a1_manual_continue(0, 1) = 0", "adt8940a1_manual_continue(0, 2) = 0"}, window.Calls("adt8940a1_manual"))
             f.CheckManual.Checked = False
             Assert.Equal("启用手动驱动", f.CheckManual.Text)
             Assert.Equal({"adt8940a1_manual_disable(0, 1) = 0", "adt8940a1_manual_disable(0, 2) = 0", "adt8940a1_manual_disable(0, 3) = 0", "adt8940a1_manual_disable(0, 4) = 0"},
-                         window.Calls().Where(Function(c) c.StartsWith("adt8940a1_manual")).Skip(2))
+                         window.Calls("adt8940a1_manual").Skip(2))
             f.m_bManualContinue.Checked = False
             f.CheckManual.Checked = True
-            Assert.Equal({"adt8940a1_manual_pmove(0, 1, 300) = 0", "adt8940a1_manual_pmove(0, 2, 10000) = 0"}, window.Calls().Where(Function(c) c.StartsWith("adt8940a1_manual")).Skip(6))
+            Assert.Equal({"adt8940a1_manual_pmove(0, 1, 300) = 0", "adt8940a1_manual_pmove(0, 2, 10000) = 0"}, window.Calls("adt8940a1_manual").Skip(6))
         End Using
     End Sub
 

@@ -40,10 +40,11 @@ Friend Class Window
     End Sub
 
     ''' <summary>
-    ''' The calls that reached the card, as "name(card, arguments) = result".
+    ''' The calls that reached the card, as "name(card, arguments) = result"; with a name, only the
+    ''' calls whose name starts with it.
     ''' </summary>
-    Public Function Calls() As String()
-        Return IO.File.ReadAllLines(traceFile)
+    Public Function Calls(Optional ByVal name As String = "") As String()
+        Return IO.File.ReadAllLines(traceFile).Where(Function(c) c.StartsWith(name)).ToArray()
     End Function
 
     ''' <summary>
