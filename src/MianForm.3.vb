@@ -82,7 +82,14 @@ Partial Public Class MianForm
     '-------------------------------------
     Private Sub Get_ControlArray()
         ' Entries are read by axis index i - 1, so the X, Y, Z, A order in each list must match
-        ' axis numbers 1 to MaxAxi.
+        ' axis numbers 1 to MaxAxi. The lists are emptied first, so each tick rebuilds them.
+        TLogPos.Clear()
+        TActPos.Clear()
+        TSpeed.Clear()
+        TLmt1.Clear()
+        TLmt2.Clear()
+        TStop0.Clear()
+        TStop1.Clear()
         TLogPos.Add(LogPosX)
         TLogPos.Add(LogPosY)
         TLogPos.Add(LogPosZ)

@@ -215,7 +215,7 @@ Partial Public Class MianForm
         If (i > 0) Or (i > 20) Then
             MsgBox("回零失败", , "提示")
 
-            GoTo done
+            Exit Sub
         End If
 checkstatus:
         CtrlCard.DoEvents()  '释放控制权，保证不宕机
@@ -499,8 +499,9 @@ checkstatus:
         Dim outputs() As Object = {OUT0, OUT1, OUT2, OUT3, OUT4, OUT5, OUT6, OUT7, OUT8, OUT9, _
                                    OUT10, OUT11, OUT12, OUT13, OUT14, OUT15}
 
-        ' Each call appends again, so the lists grow. Indices 0 to MaxOUT still point to the first
-        ' set added.
+        ' The lists are emptied first, so each call leaves MaxIN + 1 inputs and MaxOUT + 1 outputs.
+        TInput.Clear()
+        TOutput.Clear()
         For i = 0 To MaxIN
             TInput.Add(inputs(i))
         Next

@@ -18,6 +18,8 @@ Public Class MotionTests
             f.PulseA.Text = "6000"
             f.Start.PerformClick()
             window.Run(5, Function() f.RunSpeedA.Text = "3000" AndAlso f.ActPosA.Text <> "0" AndAlso f.LNT2A.Checked)
+            window.Run(0.3)
+            Assert.Equal(4, f.TLogPos.Count)
             Assert.Equal({"0", "0", "0", "3000"}, {f.RunSpeedX.Text, f.RunSpeedY.Text, f.RunSpeedZ.Text, f.RunSpeedA.Text})
             Assert.Equal({"0", "0", "0"}, Positions(f).Take(3))
             Assert.NotEqual("0", f.LogPosA.Text)
@@ -214,8 +216,14 @@ Public Class MotionTests
     End Sub
 
     <Fact>
-    Public Sub Homing_OnTheNegativeLimit_Fails()
+    Public Sub Homing_OnTheNegativeLimitOrWhileXMoves_Fails()
         Using window As New Window()
+            window.Form.Cmove.Checked = True
+            window.Form.Start.PerformClick()
+            window.Form.Return0.PerformClick()
+            Assert.Equal({"回零失败"}, window.Messages.Skip(1))
+            Assert.Equal("回零状态", window.Form.Return0Status.Text)
+            window.Form.BtnStop.PerformClick()
             window.SetInputs(0)
             window.Form.Return0.PerformClick()
             Assert.Equal("回零失败", window.Messages.Last())
