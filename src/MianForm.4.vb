@@ -234,7 +234,6 @@ checkstatus:
             MsgBox("成功", , "提示")
             Exit Sub
         End If
-done:
         If True Then GoTo checkstatus
 
     End Sub
