@@ -48,7 +48,6 @@ Partial Public Class MianForm
         Next i
     End Sub
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
-        Timer1.Enabled = True
         CheckInput()
         CheckOut()
     End Sub
