@@ -87,7 +87,7 @@ Public Class MotionTests
             f.PulseX.Text = "300"
             f.PulseY.Text = "600"
             f.Start.PerformClick()
-            window.Run(5, Function() f.LogPosZ.Text = "600")
+            window.Run(5, Function() f.LogPosX.Text = "300" AndAlso f.LogPosZ.Text = "600")
             Assert.Equal({"300", "0", "600", "0"}, Positions(f))
         End Using
     End Sub
@@ -156,11 +156,11 @@ Public Class MotionTests
             Assert.Contains("adt8940a1_set_speed(0, 1, 1000, 2000, 1000) = 0", window.Calls())
             f.Motion2.Checked = True
             f.BtnStart2.PerformClick()
-            window.Run(5, Function() f.LogPosY.Text = "800")
+            window.Run(5, Function() f.LogPosX.Text = "600" AndAlso f.LogPosY.Text = "800")
             Assert.Equal({"600", "800", "0", "0"}, Positions(f))
             f.absolute.Checked = True
             f.BtnStart2.PerformClick()
-            window.Run(5, Function() f.LogPosY.Text = "400")
+            window.Run(5, Function() f.LogPosX.Text = "300" AndAlso f.LogPosY.Text = "400")
             Assert.Equal({"300", "400", "0", "0"}, Positions(f))
             f.Motion1.Checked = True
             f.PulseX.Text = "100"
@@ -180,7 +180,7 @@ Public Class MotionTests
             f.Pulse_Y2.Text = "-200"
             f.CmdNum.Text = "5"
             f.BtnFifoInp.PerformClick()
-            window.Run(5, Function() f.LogPosY.Text = "-1000")
+            window.Run(5, Function() f.LogPosX.Text = "500" AndAlso f.LogPosY.Text = "-1000")
             Assert.Equal({"500", "-1000", "0", "0"}, Positions(f))
         End Using
     End Sub
