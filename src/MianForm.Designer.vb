@@ -37,22 +37,22 @@ Partial Class MianForm
         Me.PictureBox17 = New System.Windows.Forms.PictureBox
         Me.PictureBox16 = New System.Windows.Forms.PictureBox
         Me.PictureBox15 = New System.Windows.Forms.PictureBox
-        Me.LNT2A = New System.Windows.Forms.CheckBox
+        Me.LMT2A = New System.Windows.Forms.CheckBox
         Me.Stop1Y = New System.Windows.Forms.CheckBox
-        Me.LNT2Z = New System.Windows.Forms.CheckBox
+        Me.LMT2Z = New System.Windows.Forms.CheckBox
         Me.Stop0Y = New System.Windows.Forms.CheckBox
         Me.PictureBox14 = New System.Windows.Forms.PictureBox
         Me.PictureBox13 = New System.Windows.Forms.PictureBox
         Me.PictureBox12 = New System.Windows.Forms.PictureBox
         Me.PictureBox11 = New System.Windows.Forms.PictureBox
-        Me.LNT1A = New System.Windows.Forms.CheckBox
+        Me.LMT1A = New System.Windows.Forms.CheckBox
         Me.Stop1X = New System.Windows.Forms.CheckBox
-        Me.LNT2Y = New System.Windows.Forms.CheckBox
+        Me.LMT2Y = New System.Windows.Forms.CheckBox
         Me.Stop0X = New System.Windows.Forms.CheckBox
-        Me.LNT1Z = New System.Windows.Forms.CheckBox
-        Me.LNT2X = New System.Windows.Forms.CheckBox
-        Me.LNT1Y = New System.Windows.Forms.CheckBox
-        Me.LNT1X = New System.Windows.Forms.CheckBox
+        Me.LMT1Z = New System.Windows.Forms.CheckBox
+        Me.LMT2X = New System.Windows.Forms.CheckBox
+        Me.LMT1Y = New System.Windows.Forms.CheckBox
+        Me.LMT1X = New System.Windows.Forms.CheckBox
         Me.RunSpeedA = New System.Windows.Forms.Label
         Me.RunSpeedZ = New System.Windows.Forms.Label
         Me.ActPosA = New System.Windows.Forms.Label
@@ -150,10 +150,10 @@ Partial Class MianForm
         Me.IN3 = New System.Windows.Forms.CheckBox
         Me.IN2 = New System.Windows.Forms.CheckBox
         Me.IN1 = New System.Windows.Forms.CheckBox
-        Me.INO = New System.Windows.Forms.CheckBox
+        Me.IN0 = New System.Windows.Forms.CheckBox
         Me.TabPage4 = New System.Windows.Forms.TabPage
         Me.GroupBox5 = New System.Windows.Forms.GroupBox
-        Me.DelatStatus = New System.Windows.Forms.CheckBox
+        Me.DelayStatus = New System.Windows.Forms.CheckBox
         Me.BtnStartDelay = New System.Windows.Forms.Button
         Me.DelayTime = New System.Windows.Forms.TextBox
         Me.Label7 = New System.Windows.Forms.Label
@@ -239,7 +239,7 @@ Partial Class MianForm
         Me.GroupBox3 = New System.Windows.Forms.GroupBox
         Me.CheckManual = New System.Windows.Forms.CheckBox
         Me.m_bManualContinue = New System.Windows.Forms.CheckBox
-        Me.MotioType = New System.Windows.Forms.GroupBox
+        Me.MotionType = New System.Windows.Forms.GroupBox
         Me.Start = New System.Windows.Forms.Button
         Me.LineInp = New System.Windows.Forms.RadioButton
         Me.Cmove = New System.Windows.Forms.RadioButton
@@ -271,7 +271,7 @@ Partial Class MianForm
         Me.StartV_X = New System.Windows.Forms.TextBox
         Me.Label_Acc1 = New System.Windows.Forms.Label
         Me.Label_Speed1 = New System.Windows.Forms.Label
-        Me.Lable_AxiNo1 = New System.Windows.Forms.Label
+        Me.Label_AxiNo1 = New System.Windows.Forms.Label
         Me.Label_StartV1 = New System.Windows.Forms.Label
         Me.TabControl1 = New System.Windows.Forms.TabControl
         Me.TabPage3 = New System.Windows.Forms.TabPage
@@ -350,7 +350,7 @@ Partial Class MianForm
         CType(Me.PictureBox33, System.ComponentModel.ISupportInitialize).BeginInit()
         Me.TabPage1.SuspendLayout()
         Me.GroupBox3.SuspendLayout()
-        Me.MotioType.SuspendLayout()
+        Me.MotionType.SuspendLayout()
         Me.BasicMotionPara.SuspendLayout()
         CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PictureBox6, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -451,22 +451,22 @@ Partial Class MianForm
         Me.Status.Controls.Add(Me.PictureBox17)
         Me.Status.Controls.Add(Me.PictureBox16)
         Me.Status.Controls.Add(Me.PictureBox15)
-        Me.Status.Controls.Add(Me.LNT2A)
+        Me.Status.Controls.Add(Me.LMT2A)
         Me.Status.Controls.Add(Me.Stop1Y)
-        Me.Status.Controls.Add(Me.LNT2Z)
+        Me.Status.Controls.Add(Me.LMT2Z)
         Me.Status.Controls.Add(Me.Stop0Y)
         Me.Status.Controls.Add(Me.PictureBox14)
         Me.Status.Controls.Add(Me.PictureBox13)
         Me.Status.Controls.Add(Me.PictureBox12)
         Me.Status.Controls.Add(Me.PictureBox11)
-        Me.Status.Controls.Add(Me.LNT1A)
+        Me.Status.Controls.Add(Me.LMT1A)
         Me.Status.Controls.Add(Me.Stop1X)
-        Me.Status.Controls.Add(Me.LNT2Y)
+        Me.Status.Controls.Add(Me.LMT2Y)
         Me.Status.Controls.Add(Me.Stop0X)
-        Me.Status.Controls.Add(Me.LNT1Z)
-        Me.Status.Controls.Add(Me.LNT2X)
-        Me.Status.Controls.Add(Me.LNT1Y)
-        Me.Status.Controls.Add(Me.LNT1X)
+        Me.Status.Controls.Add(Me.LMT1Z)
+        Me.Status.Controls.Add(Me.LMT2X)
+        Me.Status.Controls.Add(Me.LMT1Y)
+        Me.Status.Controls.Add(Me.LMT1X)
         Me.Status.Controls.Add(Me.RunSpeedA)
         Me.Status.Controls.Add(Me.RunSpeedZ)
         Me.Status.Controls.Add(Me.ActPosA)
@@ -691,14 +691,14 @@ Partial Class MianForm
         Me.PictureBox15.TabIndex = 1
         Me.PictureBox15.TabStop = False
         '
-        'LNT2A
+        'LMT2A
         '
-        Me.LNT2A.AutoSize = True
-        Me.LNT2A.Location = New System.Drawing.Point(439, 174)
-        Me.LNT2A.Name = "LNT2A"
-        Me.LNT2A.Size = New System.Drawing.Size(15, 14)
-        Me.LNT2A.TabIndex = 3
-        Me.LNT2A.UseVisualStyleBackColor = True
+        Me.LMT2A.AutoSize = True
+        Me.LMT2A.Location = New System.Drawing.Point(439, 174)
+        Me.LMT2A.Name = "LMT2A"
+        Me.LMT2A.Size = New System.Drawing.Size(15, 14)
+        Me.LMT2A.TabIndex = 3
+        Me.LMT2A.UseVisualStyleBackColor = True
         '
         'Stop1Y
         '
@@ -709,14 +709,14 @@ Partial Class MianForm
         Me.Stop1Y.TabIndex = 3
         Me.Stop1Y.UseVisualStyleBackColor = True
         '
-        'LNT2Z
+        'LMT2Z
         '
-        Me.LNT2Z.AutoSize = True
-        Me.LNT2Z.Location = New System.Drawing.Point(439, 134)
-        Me.LNT2Z.Name = "LNT2Z"
-        Me.LNT2Z.Size = New System.Drawing.Size(15, 14)
-        Me.LNT2Z.TabIndex = 3
-        Me.LNT2Z.UseVisualStyleBackColor = True
+        Me.LMT2Z.AutoSize = True
+        Me.LMT2Z.Location = New System.Drawing.Point(439, 134)
+        Me.LMT2Z.Name = "LMT2Z"
+        Me.LMT2Z.Size = New System.Drawing.Size(15, 14)
+        Me.LMT2Z.TabIndex = 3
+        Me.LMT2Z.UseVisualStyleBackColor = True
         '
         'Stop0Y
         '
@@ -763,14 +763,14 @@ Partial Class MianForm
         Me.PictureBox11.TabIndex = 1
         Me.PictureBox11.TabStop = False
         '
-        'LNT1A
+        'LMT1A
         '
-        Me.LNT1A.AutoSize = True
-        Me.LNT1A.Location = New System.Drawing.Point(389, 174)
-        Me.LNT1A.Name = "LNT1A"
-        Me.LNT1A.Size = New System.Drawing.Size(15, 14)
-        Me.LNT1A.TabIndex = 3
-        Me.LNT1A.UseVisualStyleBackColor = True
+        Me.LMT1A.AutoSize = True
+        Me.LMT1A.Location = New System.Drawing.Point(389, 174)
+        Me.LMT1A.Name = "LMT1A"
+        Me.LMT1A.Size = New System.Drawing.Size(15, 14)
+        Me.LMT1A.TabIndex = 3
+        Me.LMT1A.UseVisualStyleBackColor = True
         '
         'Stop1X
         '
@@ -781,14 +781,14 @@ Partial Class MianForm
         Me.Stop1X.TabIndex = 3
         Me.Stop1X.UseVisualStyleBackColor = True
         '
-        'LNT2Y
+        'LMT2Y
         '
-        Me.LNT2Y.AutoSize = True
-        Me.LNT2Y.Location = New System.Drawing.Point(439, 96)
-        Me.LNT2Y.Name = "LNT2Y"
-        Me.LNT2Y.Size = New System.Drawing.Size(15, 14)
-        Me.LNT2Y.TabIndex = 3
-        Me.LNT2Y.UseVisualStyleBackColor = True
+        Me.LMT2Y.AutoSize = True
+        Me.LMT2Y.Location = New System.Drawing.Point(439, 96)
+        Me.LMT2Y.Name = "LMT2Y"
+        Me.LMT2Y.Size = New System.Drawing.Size(15, 14)
+        Me.LMT2Y.TabIndex = 3
+        Me.LMT2Y.UseVisualStyleBackColor = True
         '
         'Stop0X
         '
@@ -799,41 +799,41 @@ Partial Class MianForm
         Me.Stop0X.TabIndex = 3
         Me.Stop0X.UseVisualStyleBackColor = True
         '
-        'LNT1Z
+        'LMT1Z
         '
-        Me.LNT1Z.AutoSize = True
-        Me.LNT1Z.Location = New System.Drawing.Point(389, 134)
-        Me.LNT1Z.Name = "LNT1Z"
-        Me.LNT1Z.Size = New System.Drawing.Size(15, 14)
-        Me.LNT1Z.TabIndex = 3
-        Me.LNT1Z.UseVisualStyleBackColor = True
+        Me.LMT1Z.AutoSize = True
+        Me.LMT1Z.Location = New System.Drawing.Point(389, 134)
+        Me.LMT1Z.Name = "LMT1Z"
+        Me.LMT1Z.Size = New System.Drawing.Size(15, 14)
+        Me.LMT1Z.TabIndex = 3
+        Me.LMT1Z.UseVisualStyleBackColor = True
         '
-        'LNT2X
+        'LMT2X
         '
-        Me.LNT2X.AutoSize = True
-        Me.LNT2X.Location = New System.Drawing.Point(439, 64)
-        Me.LNT2X.Name = "LNT2X"
-        Me.LNT2X.Size = New System.Drawing.Size(15, 14)
-        Me.LNT2X.TabIndex = 3
-        Me.LNT2X.UseVisualStyleBackColor = True
+        Me.LMT2X.AutoSize = True
+        Me.LMT2X.Location = New System.Drawing.Point(439, 64)
+        Me.LMT2X.Name = "LMT2X"
+        Me.LMT2X.Size = New System.Drawing.Size(15, 14)
+        Me.LMT2X.TabIndex = 3
+        Me.LMT2X.UseVisualStyleBackColor = True
         '
-        'LNT1Y
+        'LMT1Y
         '
-        Me.LNT1Y.AutoSize = True
-        Me.LNT1Y.Location = New System.Drawing.Point(389, 96)
-        Me.LNT1Y.Name = "LNT1Y"
-        Me.LNT1Y.Size = New System.Drawing.Size(15, 14)
-        Me.LNT1Y.TabIndex = 3
-        Me.LNT1Y.UseVisualStyleBackColor = True
+        Me.LMT1Y.AutoSize = True
+        Me.LMT1Y.Location = New System.Drawing.Point(389, 96)
+        Me.LMT1Y.Name = "LMT1Y"
+        Me.LMT1Y.Size = New System.Drawing.Size(15, 14)
+        Me.LMT1Y.TabIndex = 3
+        Me.LMT1Y.UseVisualStyleBackColor = True
         '
-        'LNT1X
+        'LMT1X
         '
-        Me.LNT1X.AutoSize = True
-        Me.LNT1X.Location = New System.Drawing.Point(389, 64)
-        Me.LNT1X.Name = "LNT1X"
-        Me.LNT1X.Size = New System.Drawing.Size(15, 14)
-        Me.LNT1X.TabIndex = 3
-        Me.LNT1X.UseVisualStyleBackColor = True
+        Me.LMT1X.AutoSize = True
+        Me.LMT1X.Location = New System.Drawing.Point(389, 64)
+        Me.LMT1X.Name = "LMT1X"
+        Me.LMT1X.Size = New System.Drawing.Size(15, 14)
+        Me.LMT1X.TabIndex = 3
+        Me.LMT1X.UseVisualStyleBackColor = True
         '
         'RunSpeedA
         '
@@ -1463,7 +1463,7 @@ Partial Class MianForm
         Me.GroupBox13.Controls.Add(Me.IN3)
         Me.GroupBox13.Controls.Add(Me.IN2)
         Me.GroupBox13.Controls.Add(Me.IN1)
-        Me.GroupBox13.Controls.Add(Me.INO)
+        Me.GroupBox13.Controls.Add(Me.IN0)
         Me.GroupBox13.Location = New System.Drawing.Point(33, 15)
         Me.GroupBox13.Name = "GroupBox13"
         Me.GroupBox13.Size = New System.Drawing.Size(374, 294)
@@ -1899,16 +1899,16 @@ Partial Class MianForm
         Me.IN1.Text = "XLMT+/IN1"
         Me.IN1.UseVisualStyleBackColor = True
         '
-        'INO
+        'IN0
         '
-        Me.INO.AutoSize = True
-        Me.INO.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
-        Me.INO.Location = New System.Drawing.Point(5, 19)
-        Me.INO.Name = "INO"
-        Me.INO.Size = New System.Drawing.Size(78, 16)
-        Me.INO.TabIndex = 0
-        Me.INO.Text = "XLMT-/IN0"
-        Me.INO.UseVisualStyleBackColor = True
+        Me.IN0.AutoSize = True
+        Me.IN0.CheckAlign = System.Drawing.ContentAlignment.MiddleRight
+        Me.IN0.Location = New System.Drawing.Point(5, 19)
+        Me.IN0.Name = "IN0"
+        Me.IN0.Size = New System.Drawing.Size(78, 16)
+        Me.IN0.TabIndex = 0
+        Me.IN0.Text = "XLMT-/IN0"
+        Me.IN0.UseVisualStyleBackColor = True
         '
         'TabPage4
         '
@@ -1926,7 +1926,7 @@ Partial Class MianForm
         '
         'GroupBox5
         '
-        Me.GroupBox5.Controls.Add(Me.DelatStatus)
+        Me.GroupBox5.Controls.Add(Me.DelayStatus)
         Me.GroupBox5.Controls.Add(Me.BtnStartDelay)
         Me.GroupBox5.Controls.Add(Me.DelayTime)
         Me.GroupBox5.Controls.Add(Me.Label7)
@@ -1939,15 +1939,15 @@ Partial Class MianForm
         Me.GroupBox5.TabStop = False
         Me.GroupBox5.Text = "延时"
         '
-        'DelatStatus
+        'DelayStatus
         '
-        Me.DelatStatus.AutoSize = True
-        Me.DelatStatus.Location = New System.Drawing.Point(147, 109)
-        Me.DelatStatus.Name = "DelatStatus"
-        Me.DelatStatus.Size = New System.Drawing.Size(72, 16)
-        Me.DelatStatus.TabIndex = 3
-        Me.DelatStatus.Text = "延时状态"
-        Me.DelatStatus.UseVisualStyleBackColor = True
+        Me.DelayStatus.AutoSize = True
+        Me.DelayStatus.Location = New System.Drawing.Point(147, 109)
+        Me.DelayStatus.Name = "DelayStatus"
+        Me.DelayStatus.Size = New System.Drawing.Size(72, 16)
+        Me.DelayStatus.TabIndex = 3
+        Me.DelayStatus.Text = "延时状态"
+        Me.DelayStatus.UseVisualStyleBackColor = True
         '
         'BtnStartDelay
         '
@@ -2826,7 +2826,7 @@ Partial Class MianForm
         Me.TabPage1.Controls.Add(Me.Return0Status)
         Me.TabPage1.Controls.Add(Me.Return0)
         Me.TabPage1.Controls.Add(Me.GroupBox3)
-        Me.TabPage1.Controls.Add(Me.MotioType)
+        Me.TabPage1.Controls.Add(Me.MotionType)
         Me.TabPage1.Controls.Add(Me.BasicMotionPara)
         Me.TabPage1.Location = New System.Drawing.Point(4, 24)
         Me.TabPage1.Name = "TabPage1"
@@ -2886,19 +2886,19 @@ Partial Class MianForm
         Me.m_bManualContinue.Text = "手动连续"
         Me.m_bManualContinue.UseVisualStyleBackColor = True
         '
-        'MotioType
+        'MotionType
         '
-        Me.MotioType.Controls.Add(Me.Start)
-        Me.MotioType.Controls.Add(Me.LineInp)
-        Me.MotioType.Controls.Add(Me.Cmove)
-        Me.MotioType.Controls.Add(Me.Pmove)
-        Me.MotioType.Location = New System.Drawing.Point(512, 157)
-        Me.MotioType.Name = "MotioType"
-        Me.MotioType.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.MotioType.Size = New System.Drawing.Size(185, 107)
-        Me.MotioType.TabIndex = 2
-        Me.MotioType.TabStop = False
-        Me.MotioType.Text = "运动类型"
+        Me.MotionType.Controls.Add(Me.Start)
+        Me.MotionType.Controls.Add(Me.LineInp)
+        Me.MotionType.Controls.Add(Me.Cmove)
+        Me.MotionType.Controls.Add(Me.Pmove)
+        Me.MotionType.Location = New System.Drawing.Point(512, 157)
+        Me.MotionType.Name = "MotionType"
+        Me.MotionType.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me.MotionType.Size = New System.Drawing.Size(185, 107)
+        Me.MotionType.TabIndex = 2
+        Me.MotionType.TabStop = False
+        Me.MotionType.Text = "运动类型"
         '
         'Start
         '
@@ -2970,7 +2970,7 @@ Partial Class MianForm
         Me.BasicMotionPara.Controls.Add(Me.StartV_X)
         Me.BasicMotionPara.Controls.Add(Me.Label_Acc1)
         Me.BasicMotionPara.Controls.Add(Me.Label_Speed1)
-        Me.BasicMotionPara.Controls.Add(Me.Lable_AxiNo1)
+        Me.BasicMotionPara.Controls.Add(Me.Label_AxiNo1)
         Me.BasicMotionPara.Controls.Add(Me.Label_StartV1)
         Me.BasicMotionPara.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.BasicMotionPara.Location = New System.Drawing.Point(71, 50)
@@ -3213,14 +3213,14 @@ Partial Class MianForm
         Me.Label_Speed1.TabIndex = 0
         Me.Label_Speed1.Text = "驱动速度"
         '
-        'Lable_AxiNo1
+        'Label_AxiNo1
         '
-        Me.Lable_AxiNo1.AutoSize = True
-        Me.Lable_AxiNo1.Location = New System.Drawing.Point(20, 24)
-        Me.Lable_AxiNo1.Name = "Lable_AxiNo1"
-        Me.Lable_AxiNo1.Size = New System.Drawing.Size(29, 12)
-        Me.Lable_AxiNo1.TabIndex = 0
-        Me.Lable_AxiNo1.Text = "轴号"
+        Me.Label_AxiNo1.AutoSize = True
+        Me.Label_AxiNo1.Location = New System.Drawing.Point(20, 24)
+        Me.Label_AxiNo1.Name = "Label_AxiNo1"
+        Me.Label_AxiNo1.Size = New System.Drawing.Size(29, 12)
+        Me.Label_AxiNo1.TabIndex = 0
+        Me.Label_AxiNo1.Text = "轴号"
         '
         'Label_StartV1
         '
@@ -3612,8 +3612,8 @@ Partial Class MianForm
         Me.TabPage1.PerformLayout()
         Me.GroupBox3.ResumeLayout(False)
         Me.GroupBox3.PerformLayout()
-        Me.MotioType.ResumeLayout(False)
-        Me.MotioType.PerformLayout()
+        Me.MotionType.ResumeLayout(False)
+        Me.MotionType.PerformLayout()
         Me.BasicMotionPara.ResumeLayout(False)
         Me.BasicMotionPara.PerformLayout()
         CType(Me.PictureBox7, System.ComponentModel.ISupportInitialize).EndInit()

@@ -56,7 +56,7 @@ Partial Class MianForm
     Friend WithEvents IN3 As System.Windows.Forms.CheckBox
     Friend WithEvents IN2 As System.Windows.Forms.CheckBox
     Friend WithEvents IN1 As System.Windows.Forms.CheckBox
-    Friend WithEvents INO As System.Windows.Forms.CheckBox
+    Friend WithEvents IN0 As System.Windows.Forms.CheckBox
     Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
     Friend WithEvents BtnLockPos As System.Windows.Forms.Button
     Friend WithEvents BtnLockMode As System.Windows.Forms.Button

@@ -67,10 +67,10 @@ Partial Public Class MianForm
     Private Sub CardIndex_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CardIndex.SelectedIndexChanged '获取卡号，以卡号为索引
         gCardIndex = CardIndex.Text
         ToolStripStatusLabel1.Text = "硬件版本："
-        Dim strHardwareVer As Single
+        Dim verhard As Single
         ' The version is a Single, appended to the label in the current culture's number format.
-        strHardwareVer = adt8940a1_get_hardware_ver(gCardIndex)
-        ToolStripStatusLabel1.Text &= strHardwareVer
+        verhard = adt8940a1_get_hardware_ver(gCardIndex)
+        ToolStripStatusLabel1.Text &= verhard
     End Sub
 
 End Class

@@ -54,7 +54,7 @@ Partial Class MianForm
     Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
     Friend WithEvents CheckManual As System.Windows.Forms.CheckBox
     Friend WithEvents m_bManualContinue As System.Windows.Forms.CheckBox
-    Friend WithEvents MotioType As GroupBox
+    Friend WithEvents MotionType As GroupBox
     Friend WithEvents Start As Button
     Friend WithEvents LineInp As RadioButton
     Friend WithEvents Cmove As RadioButton

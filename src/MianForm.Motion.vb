@@ -357,7 +357,7 @@ checkstatus:
     ''' <summary>
     ''' Stores the latch counter and active level that BtnLockMode later sends to every axis.
     ''' </summary>
-    Private Sub RefreshPara1ock()
+    Private Sub RefreshParaLock()
         If RLLog.Checked Then m_counter = 0
         If RLAct.Checked Then m_counter = 1
 
@@ -366,7 +366,7 @@ checkstatus:
     End Sub
     Private Sub BtnLockMode_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnLockMode.Click
         Dim i As Integer
-        RefreshPara1ock()
+        RefreshParaLock()
         For i = 1 To MaxAxi
             CtrlCard.Setup_LockPosition(i, 1, m_counter, m_effective)
         Next
@@ -400,8 +400,8 @@ checkstatus:
         Thread.Sleep(10)    '延时10ms
         ' CBool maps any non-zero status to True. The loop ends only when the delay status reads
         ' 0.
-        DelatStatus.Checked = CBool(CtrlCard.Get_DelayStatus)
-        If DelatStatus.Checked = False Then Exit Sub
+        DelayStatus.Checked = CBool(CtrlCard.Get_DelayStatus)
+        If DelayStatus.Checked = False Then Exit Sub
         If True Then GoTo checkstatus
     End Sub
 
@@ -491,7 +491,7 @@ checkstatus:
         Dim i As Integer
         ' There are 40 input controls and 16 output controls, so MaxIN can be at most 39 and
         ' MaxOUT at most 15.
-        Dim inputs() As Object = {INO, IN1, IN2, IN3, IN4, IN5, IN6, IN7, IN8, IN9, _
+        Dim inputs() As Object = {IN0, IN1, IN2, IN3, IN4, IN5, IN6, IN7, IN8, IN9, _
                                   IN10, IN11, IN12, IN13, IN14, IN15, IN16, IN17, IN18, IN19, _
                                   IN20, IN21, IN22, IN23, IN24, IN25, IN26, IN27, IN28, IN29, _
                                   IN30, IN31, IN32, IN33, IN34, IN35, IN36, IN37, IN38, IN39}

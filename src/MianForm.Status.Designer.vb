@@ -25,18 +25,18 @@ Partial Class MianForm
     Friend WithEvents Stop1Z As System.Windows.Forms.CheckBox
     Friend WithEvents Stop0A As System.Windows.Forms.CheckBox
     Friend WithEvents Stop0Z As System.Windows.Forms.CheckBox
-    Friend WithEvents LNT2A As System.Windows.Forms.CheckBox
+    Friend WithEvents LMT2A As System.Windows.Forms.CheckBox
     Friend WithEvents Stop1Y As System.Windows.Forms.CheckBox
-    Friend WithEvents LNT2Z As System.Windows.Forms.CheckBox
+    Friend WithEvents LMT2Z As System.Windows.Forms.CheckBox
     Friend WithEvents Stop0Y As System.Windows.Forms.CheckBox
-    Friend WithEvents LNT1A As System.Windows.Forms.CheckBox
+    Friend WithEvents LMT1A As System.Windows.Forms.CheckBox
     Friend WithEvents Stop1X As System.Windows.Forms.CheckBox
-    Friend WithEvents LNT2Y As System.Windows.Forms.CheckBox
+    Friend WithEvents LMT2Y As System.Windows.Forms.CheckBox
     Friend WithEvents Stop0X As System.Windows.Forms.CheckBox
-    Friend WithEvents LNT1Z As System.Windows.Forms.CheckBox
-    Friend WithEvents LNT2X As System.Windows.Forms.CheckBox
-    Friend WithEvents LNT1Y As System.Windows.Forms.CheckBox
-    Friend WithEvents LNT1X As System.Windows.Forms.CheckBox
+    Friend WithEvents LMT1Z As System.Windows.Forms.CheckBox
+    Friend WithEvents LMT2X As System.Windows.Forms.CheckBox
+    Friend WithEvents LMT1Y As System.Windows.Forms.CheckBox
+    Friend WithEvents LMT1X As System.Windows.Forms.CheckBox
     Friend WithEvents RunSpeedA As System.Windows.Forms.Label
     Friend WithEvents RunSpeedZ As System.Windows.Forms.Label
     Friend WithEvents ActPosA As System.Windows.Forms.Label

@@ -10,7 +10,7 @@ Partial Public Class MianForm
 	Friend WithEvents StartV_X As System.Windows.Forms.TextBox
 	Friend WithEvents Label_Acc1 As System.Windows.Forms.Label
 	Friend WithEvents Label_Speed1 As System.Windows.Forms.Label
-	Friend WithEvents Lable_AxiNo1 As System.Windows.Forms.Label
+	Friend WithEvents Label_AxiNo1 As System.Windows.Forms.Label
 	Friend WithEvents Label_StartV1 As System.Windows.Forms.Label
 	Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
 	Friend WithEvents IN39 As System.Windows.Forms.CheckBox
@@ -22,7 +22,7 @@ Partial Public Class MianForm
 	Friend WithEvents HARLOW As System.Windows.Forms.RadioButton
 	Friend WithEvents GroupBox4 As System.Windows.Forms.GroupBox
 	Friend WithEvents GroupBox5 As System.Windows.Forms.GroupBox
-	Friend WithEvents DelatStatus As System.Windows.Forms.CheckBox
+	Friend WithEvents DelayStatus As System.Windows.Forms.CheckBox
 	Friend WithEvents BtnStartDelay As System.Windows.Forms.Button
 	Friend WithEvents DelayTime As System.Windows.Forms.TextBox
 	Friend WithEvents Label7 As System.Windows.Forms.Label

@@ -9,7 +9,7 @@ Public Class IOTests
             f.OUT3.Checked = True
             window.Run(5, Function() f.IN39.Checked)
             Assert.Equal({40, 16}, {f.TInput.Count, f.TOutput.Count})
-            Assert.Equal({False, True, False, True}, {f.INO.Checked, f.IN5.Checked, f.IN6.Checked, f.IN39.Checked})
+            Assert.Equal({False, True, False, True}, {f.IN0.Checked, f.IN5.Checked, f.IN6.Checked, f.IN39.Checked})
             Assert.Equal({"adt8940a1_write_bit(0, 3, 1) = 0"}, window.Calls("adt8940a1_write_bit"))
             f.BtnAllOpen.PerformClick()
             window.Run(0.3)

@@ -17,7 +17,7 @@ Public Class MotionTests
             f.CheckAxiA.Checked = True
             f.PulseA.Text = "6000"
             f.Start.PerformClick()
-            window.Run(5, Function() f.RunSpeedA.Text = "3000" AndAlso f.ActPosA.Text <> "0" AndAlso f.LNT2A.Checked)
+            window.Run(5, Function() f.RunSpeedA.Text = "3000" AndAlso f.ActPosA.Text <> "0" AndAlso f.LMT2A.Checked)
             window.Run(0.3)
             Assert.Equal(4, f.TLogPos.Count)
             Assert.Equal({"0", "0", "0", "3000"}, {f.RunSpeedX.Text, f.RunSpeedY.Text, f.RunSpeedZ.Text, f.RunSpeedA.Text})
@@ -25,8 +25,8 @@ Public Class MotionTests
             Assert.NotEqual("0", f.LogPosA.Text)
             Assert.NotEqual("0", f.ActPosA.Text)
             Assert.Equal({True, False, False, False, False, False, False, True, False, False, True, False, False, True, False, False},
-                         {f.LNT1X.Checked, f.LNT2X.Checked, f.Stop0X.Checked, f.Stop1X.Checked, f.LNT1Y.Checked, f.LNT2Y.Checked, f.Stop0Y.Checked, f.Stop1Y.Checked,
-                          f.LNT1Z.Checked, f.LNT2Z.Checked, f.Stop0Z.Checked, f.Stop1Z.Checked, f.LNT1A.Checked, f.LNT2A.Checked, f.Stop0A.Checked, f.Stop1A.Checked})
+                         {f.LMT1X.Checked, f.LMT2X.Checked, f.Stop0X.Checked, f.Stop1X.Checked, f.LMT1Y.Checked, f.LMT2Y.Checked, f.Stop0Y.Checked, f.Stop1Y.Checked,
+                          f.LMT1Z.Checked, f.LMT2Z.Checked, f.Stop0Z.Checked, f.Stop1Z.Checked, f.LMT1A.Checked, f.LMT2A.Checked, f.Stop0A.Checked, f.Stop1A.Checked})
         End Using
     End Sub
 

@@ -78,7 +78,7 @@ Public Class SetupTests
             Dim time As Stopwatch = Stopwatch.StartNew()
             f.BtnStartDelay.PerformClick()
             Assert.InRange(time.Elapsed.TotalSeconds, 0.3, 2)
-            Assert.False(f.DelatStatus.Checked)
+            Assert.False(f.DelayStatus.Checked)
         End Using
     End Sub
 
