@@ -1,6 +1,3 @@
-Imports System.Windows.Forms.VisualStyles.VisualStyleElement.ToolBar
-Imports System.Data.OleDb
-
 Partial Public Class MianForm
     Inherits System.Windows.Forms.Form
 
@@ -38,8 +35,7 @@ Partial Public Class MianForm
     Private Sub CheckOut()
         RefreshParaIO()
         Dim i As Integer
-        ' Always writes outputs 0 to 15, whatever MaxOUT is, so TOutput needs at least 16 entries.
-        For i = 0 To 15
+        For i = 0 To MaxOUT
             If TOutput(i).Checked Then
                 Write_Output(i, 1)
             Else

@@ -1,6 +1,5 @@
 Option Explicit On
 Imports System.Threading
-Imports Microsoft.win32
 
 Partial Public Class MianForm
     Inherits System.Windows.Forms.Form
@@ -200,7 +199,7 @@ Partial Public Class MianForm
             End If
         Else
             '禁用手动驱动
-            For i = 1 To 4
+            For i = 1 To MaxAxi
                 CtrlCard.Disable_Manu(i)
             Next i
         End If
@@ -234,7 +233,7 @@ checkstatus:
             MsgBox("成功", , "提示")
             Exit Sub
         End If
-        If True Then GoTo checkstatus
+        GoTo checkstatus
 
     End Sub
     Private Sub RefreshPara1()
@@ -383,7 +382,7 @@ checkstatus:
             CtrlCard.Get_LockStatus(i + 1, status)
             If status Then CtrlCard.Get_LockPosition(i + 1, arrPos(i))
         Next
-        MsgBox("锁存的位置    X:" & arrPos(0) & "  Y:" & arrPos(1) & "  Z:" & arrPos(2) & "  A:" & arrPos(3), , )
+        MsgBox("锁存的位置    X:" & arrPos(0) & "  Y:" & arrPos(1) & "  Z:" & arrPos(2) & "  A:" & arrPos(3))
     End Sub
 
     Private Sub BtnClearLock_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnClearLock.Click
@@ -402,7 +401,7 @@ checkstatus:
         ' 0.
         DelayStatus.Checked = CBool(CtrlCard.Get_DelayStatus)
         If DelayStatus.Checked = False Then Exit Sub
-        If True Then GoTo checkstatus
+        GoTo checkstatus
     End Sub
 
     Private Sub BtnSure_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BtnSure.Click
@@ -417,7 +416,7 @@ checkstatus:
         Next i
 
         CtrlCard.Setup_HardStop(ENABLE_HAR.Checked, HARHIGH.Checked)
-        MsgBox("设置成功！", , )
+        MsgBox("设置成功！")
     End Sub
     Private Sub RefreshParaFifoInp()
         TPulse2(0) = CInt(Pulse_X2.Text)
@@ -483,7 +482,7 @@ checkstatus:
                         adt8948A1m.adt8940a1_fifo_inp_move4(CtrlCard.gCardIndex, TPulse2(0), TPulse2(1), TPulse2(2), TPulse2(3), Speed2(MinAxi - 1))
                 End Select
             Else
-                MsgBox("缓存已满，稍后添加！", , )
+                MsgBox("缓存已满，稍后添加！")
             End If
         Next i
     End Sub
